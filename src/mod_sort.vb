@@ -1,5 +1,15 @@
 Module mod_sort
 
+    '# Laufende Sortierung
+    Public G_IS_SORTING As Boolean
+    Public G_ABORT_SORT As Boolean
+    Public G_LAST_SORT As String
+
+    '# Zeitmessung
+    Public G_TIME_COUNTER1 As Long
+    Public G_TIME_COUNTER2 As Long
+    Public G_TIME_FREQUENCY As Long
+
     Sub exDoSort(ByVal type)
         Dim temp As String = form_main.txtInput.Text
         Dim arr() As String

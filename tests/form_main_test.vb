@@ -1,0 +1,112 @@
+''' <summary>
+''' Drives the program through its main window and options window as a user does; the globals are
+''' shared, so the tests run one at a time (-parallel none).
+''' </summary>
+Public Class form_main_test
+    Private ReadOnly Main As form_main = Global.Sortierverfahren.My.MyProject.Forms.form_main
+    Private ReadOnly Options As form_options = Global.Sortierverfahren.My.MyProject.Forms.form_options
+
+    Public Sub New()
+        Main.Show()
+        Options.chkSplitChar.Checked = True
+        Options.chkGraphEnabled.Checked = False
+    End Sub
+
+    Private Function Sort(ByVal input As String, ByVal button As Button) As String
+        Main.txtInput.Text = input
+        button.PerformClick()
+        Return Main.txtOutput.Text
+    End Function
+
+    ' Runs a sort while a timer calls onTick every 30 ms, as a user acting during the sort.
+    Private Function SortWithTimer(ByVal input As String, ByVal onTick As EventHandler) As String
+        Dim timer As New Timer With {.Interval = 30}
+        AddHandler timer.Tick, onTick
+        timer.Start()
+        Sort(input, Main.xSortBubble)
+        timer.Dispose()
+        Return Main.txtOutput.Text
+    End Function
+
+    <Fact>
+    Sub Start_ShowsOptionsBesideMain_AndReopensThemAfterClose()
+        Assert.True(Options.Visible)
+        Assert.Equal(Main.Left + Main.Width + 5, Options.Left)
+        Assert.Equal(Main.Top, Options.Top)
+
+        Options.Close()
+        Assert.False(Options.Visible)
+        Main.xOptions.PerformClick()
+        Assert.True(Options.Visible)
+    End Sub
+
+    <Theory>
+    <InlineData("xSortBubble", "Bubble Sort")>
+    <InlineData("xSortIntern", "VB.Net-Intern Sort")>
+    <InlineData("xSortQuick", "Quick Sort")>
+    Sub SortByCharacters_ShowsResultMethodAndTime(ByVal button As String, ByVal method As String)
+        Assert.Equal("abcd", Sort("dcba", Main.Controls(button)))
+        Assert.Equal(method, Main.lblStatus.Text)
+        Assert.Matches("^\d+[.,]\d{3} ms$", Main.lblTime.Text)
+    End Sub
+
+    <Fact>
+    Sub SortByWords_DropsPunctuation_AndEndsEachWordWithSpace()
+        Options.chkSplitWord.Checked = True
+        Assert.Equal("apfel Birne Kiwi ", Sort("Kiwi, apfel! Birne.", Main.xSortBubble))
+    End Sub
+
+    <Fact>
+    Sub SortBySeparator_SortsParts_AndDoesNothingWithoutSeparator()
+        Options.chkSplitSep.Checked = True
+        Options.txtSplitSep.Text = ";"
+        Assert.Equal("Apfel kiwi zitrone", Sort("kiwi;Apfel;zitrone", Main.xSortQuick))
+
+        Options.txtSplitSep.Text = ""
+        Assert.Equal("Apfel kiwi zitrone", Sort("b;a", Main.xSortQuick))
+    End Sub
+
+    <Fact>
+    Sub Stepwise_ColoursAndShowsActiveElement_ThenShowsSortedText()
+        Options.chkGraphEnabled.Checked = True
+        Options.chkGraphColor.Checked = True
+        Options.numGraphInterval.Value = 10
+        Dim letters As String = "", colours As New List(Of Color)
+
+        Dim result = SortWithTimer("hgfedcba", Sub()
+                                                   letters &= Main.lblGraphLetter.Text
+                                                   colours.Add(Main.txtOutput.SelectionBackColor)
+                                               End Sub)
+
+        Assert.Equal("abcdefgh", result)
+        ' 28 swaps, each after its 10 ms delay.
+        Assert.True(Double.Parse(Main.lblTime.Text.Replace(" ms", "")) >= 280)
+        Assert.NotEqual("", letters)
+        Assert.Contains(Color.LightBlue, colours)
+        Assert.False(Main.lblGraphLetter.Visible)
+    End Sub
+
+    <Fact>
+    Sub Abort_StopsStepwiseSort_AndShowsPartlySortedText()
+        Options.chkGraphEnabled.Checked = True
+        Options.numGraphInterval.Value = 25
+        Dim input = "zyxwvutsrqponmlkjihgfedcba"
+
+        Dim result = SortWithTimer(input, Sub() Main.xSortAbort.PerformClick())
+
+        Assert.NotEqual(input, result)
+        Assert.NotEqual("abcdefghijklmnopqrstuvwxyz", result)
+        Assert.Equal("abcdefghijklmnopqrstuvwxyz", String.Concat(result.OrderBy(Function(c) c)))
+        Assert.False(Main.xSortAbort.Enabled)
+    End Sub
+
+    <Fact>
+    Sub EvaluateChar_KeysFirstCharacterByLetterCaseAndAccent()
+        Assert.Equal(0.0, exEvaluateChar(""))
+        Assert.Equal(97.0, exEvaluateChar("az"))
+        Assert.Equal(97.5, exEvaluateChar("A"))
+        Assert.Equal(97.75, exEvaluateChar("ä"))
+        Assert.Equal(98.0, exEvaluateChar("b"))
+        Assert.Equal(98.25, exEvaluateChar("Ä"))
+    End Sub
+End Class
