@@ -32,7 +32,7 @@ Module mod_sort_ripple
 
             Next i
 
-            For i = arr.Length - 1 To 1 + k Step -1
+            For i = arr.Length - 1 To k Step -1
 
                 If exEvaluateChar(CType(arr(i - 1), String)) > exEvaluateChar(CType(arr(i), String)) Then
 

@@ -51,6 +51,11 @@ Public Class form_main_test
     End Sub
 
     <Fact>
+    Sub RippleSort_SortsCharacters()
+        Assert.Equal("abcde", Sort("cdeab", Main.xSortRipple))
+    End Sub
+
+    <Fact>
     Sub SortByWords_DropsPunctuation_AndEndsEachWordWithSpace()
         Options.chkSplitWord.Checked = True
         Assert.Equal("apfel Birne Kiwi ", Sort("Kiwi, apfel! Birne.", Main.xSortBubble))
