@@ -1,7 +1,7 @@
 Module mod_sort_quick
 
     Public Function exQuickSort(ByVal arr As System.Array)
-        QuickSort(arr, 0, arr.Length - 1)
+        If 0 < arr.Length - 1 Then QuickSort(arr, 0, arr.Length - 1)
         Return arr
     End Function
 

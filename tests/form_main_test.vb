@@ -56,6 +56,12 @@ Public Class form_main_test
     End Sub
 
     <Fact>
+    Sub QuickSort_ReturnsOnEmptyInput()
+        Main.txtOutput.Text = "vorher"
+        Assert.Equal("", Sort("", Main.xSortQuick))
+    End Sub
+
+    <Fact>
     Sub SortByWords_DropsPunctuation_AndEndsEachWordWithSpace()
         Options.chkSplitWord.Checked = True
         Assert.Equal("apfel Birne Kiwi ", Sort("Kiwi, apfel! Birne.", Main.xSortBubble))
