@@ -33,8 +33,8 @@ Module mod_sort
                 Return
             End If
             arr = exSplitArrayFromText(temp, G_CFG_SPLIT_SEPARATOR)
-            ' Parts are rejoined with a space, not the separator; the last part gets none.
-            arr = exAppendTextToArray(arr, " ", False)
+            ' Parts are rejoined with a space, not the separator, the last one included as for words.
+            arr = exAppendTextToArray(arr, " ", True)
         Else
             Return
         End If

@@ -71,10 +71,10 @@ Public Class form_main_test
     Sub SortBySeparator_SortsParts_AndDoesNothingWithoutSeparator()
         Options.chkSplitSep.Checked = True
         Options.txtSplitSep.Text = ";"
-        Assert.Equal("Apfel kiwi zitrone", Sort("kiwi;Apfel;zitrone", Main.xSortQuick))
+        Assert.Equal("Apfel birne kiwi ", Sort("kiwi;Apfel;birne", Main.xSortQuick))
 
         Options.txtSplitSep.Text = ""
-        Assert.Equal("Apfel kiwi zitrone", Sort("b;a", Main.xSortQuick))
+        Assert.Equal("Apfel birne kiwi ", Sort("b;a", Main.xSortQuick))
     End Sub
 
     <Fact>
