@@ -18,6 +18,15 @@ Public Class form_main
     Private Sub xSortQuick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xSortQuick.Click
         Call exDoSort("Quick Sort")
     End Sub
+    Private Sub timeAuto_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timeAuto.Tick
+        ' Letzte Auswahl repeats the method last run.
+        Dim type As String = G_LAST_SORT
+        If form_options.radAutoBubble.Checked Then type = "Bubble Sort"
+        If form_options.radAutoIntern.Checked Then type = "VB.Net-Intern Sort"
+        If form_options.radAutoRipple.Checked Then type = "Ripple Sort"
+        If form_options.radAutoQuick.Checked Then type = "Quick Sort"
+        Call exDoSort(type)
+    End Sub
     Private Sub xSortAbort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xSortAbort.Click
         G_ABORT_SORT = True
     End Sub

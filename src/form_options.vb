@@ -36,7 +36,7 @@ Public Class form_options
     End Sub
 
     Private Sub numAutoInterval_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numAutoInterval.ValueChanged
-        form_main.timeAuto.Enabled = True
+        form_main.timeAuto.Enabled = chkAutoEnabled.Checked
         ' The designer range of 50 to 20000 keeps Interval above zero, as Timer requires.
         form_main.timeAuto.Interval = Convert.ToInt32(numAutoInterval.Value)
     End Sub

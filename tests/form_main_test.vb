@@ -10,6 +10,7 @@ Public Class form_main_test
         Main.Show()
         Options.chkSplitChar.Checked = True
         Options.chkGraphEnabled.Checked = False
+        Options.chkAutoEnabled.Checked = False
     End Sub
 
     Private Function Sort(ByVal input As String, ByVal button As Button) As String
@@ -109,6 +110,36 @@ Public Class form_main_test
         Assert.NotEqual("abcdefghijklmnopqrstuvwxyz", result)
         Assert.Equal("abcdefghijklmnopqrstuvwxyz", String.Concat(result.OrderBy(Function(c) c)))
         Assert.False(Main.xSortAbort.Enabled)
+    End Sub
+
+    ' Types the input, clears the output and lets the events of the next 300 ms run.
+    Private Function AfterTicks(ByVal input As String) As String
+        Main.txtInput.Text = input
+        Main.txtOutput.Text = ""
+        Dim until = Now.AddMilliseconds(300)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+        Return Main.txtOutput.Text
+    End Function
+
+    <Theory>
+    <InlineData("radAutoIntern", "VB.Net-Intern Sort")>
+    <InlineData("radAutoLast", "Ripple Sort")>
+    Sub AutoSort_TickSortsInputWithChosenMethod(ByVal radio As String, ByVal method As String)
+        Sort("ba", Main.xSortRipple)
+        Options.chkAutoEnabled.Checked = True
+        CType(Options.grpAuto.Controls(radio), RadioButton).Checked = True
+        Options.numAutoInterval.Value = 50
+
+        Assert.Equal("xyz", AfterTicks("zyx"))
+        Assert.Equal(method, Main.lblStatus.Text)
+    End Sub
+
+    <Fact>
+    Sub AutoSort_Off_SortsNothing_EvenWhenIntervalChanges()
+        Options.numAutoInterval.Value = 60
+        Assert.Equal("", AfterTicks("zyx"))
     End Sub
 
     <Fact>
