@@ -27,7 +27,7 @@ Module mod_helper
         Dim arr
 
         ' Adjacent separators yield empty elements.
-        arr = text.Split(sep)
+        arr = text.Split(New String() {sep}, StringSplitOptions.None)
 
         Return arr
     End Function

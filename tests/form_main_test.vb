@@ -73,6 +73,8 @@ Public Class form_main_test
         Options.chkSplitSep.Checked = True
         Options.txtSplitSep.Text = ";"
         Assert.Equal("Apfel birne kiwi ", Sort("kiwi;Apfel;birne", Main.xSortQuick))
+        Options.txtSplitSep.Text = ", "
+        Assert.Equal("Apfel birne kiwi ", Sort("kiwi, Apfel, birne", Main.xSortQuick))
 
         Options.txtSplitSep.Text = ""
         Assert.Equal("Apfel birne kiwi ", Sort("b;a", Main.xSortQuick))
