@@ -18,14 +18,14 @@ Module mod_sort_quick
 
         Do
 
-            Do While exEvaluateChar(CType(arr(idx_1), String)) < CDbl(exEvaluateChar(CType(mid_wert, String)))
+            Do While exEvaluateChar(arr(idx_1)) < exEvaluateChar(mid_wert)
                 ' Nach rechts bis Wert >= MID gefunden
 
                 idx_1 = idx_1 + 1
 
             Loop
 
-            Do While exEvaluateChar(CType(arr(idx_2), String)) > exEvaluateChar(CType(mid_wert, String))
+            Do While exEvaluateChar(arr(idx_2)) > exEvaluateChar(mid_wert)
                 ' Nach links bis Wert <= MID gefunden
 
                 idx_2 = idx_2 - 1

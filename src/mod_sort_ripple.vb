@@ -18,7 +18,7 @@ Module mod_sort_ripple
             ' bound shrinks by one per round.
             For i = 1 To arr.Length - k
 
-                If exEvaluateChar(CType(arr(i - 1), String)) > exEvaluateChar(CType(arr(i), String)) Then
+                If exEvaluateChar(arr(i - 1)) > exEvaluateChar(arr(i)) Then
 
                     arr = mod_helper.exArraySwap(arr, i - 1, i)
                     exVisualizeStepwise(arr, i + 1)
@@ -34,7 +34,7 @@ Module mod_sort_ripple
 
             For i = arr.Length - 1 To k Step -1
 
-                If exEvaluateChar(CType(arr(i - 1), String)) > exEvaluateChar(CType(arr(i), String)) Then
+                If exEvaluateChar(arr(i - 1)) > exEvaluateChar(arr(i)) Then
 
                     arr = mod_helper.exArraySwap(arr, i - 1, i)
                     exVisualizeStepwise(arr, i)
