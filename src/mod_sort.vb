@@ -14,7 +14,7 @@ Module mod_sort
         Dim temp As String = form_main.txtInput.Text
         Dim arr() As String
 
-        temp = temp.Replace(Chr(10), "")
+        temp = temp.Replace(vbLf, "")
 
         If (G_CFG_SPLIT = "Zeichen") Then
             'Get Array
