@@ -24,12 +24,8 @@ Module mod_helper
     End Function
 
     Function exSplitArrayFromText(ByVal text As String, ByVal sep As String)
-        Dim arr
-
         ' Adjacent separators yield empty elements.
-        arr = text.Split(New String() {sep}, StringSplitOptions.None)
-
-        Return arr
+        Return text.Split(New String() {sep}, StringSplitOptions.None)
     End Function
 
     ''' <summary>
