@@ -51,7 +51,7 @@ Public Class form_options
     Private Sub chkGraphColor_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkGraphColor.CheckedChanged
         G_CFG_STEPWISE_COLOR = chkGraphColor.Checked
     End Sub
-    Private Sub numAutoGraph_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numGraphInterval.ValueChanged
+    Private Sub numGraphInterval_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numGraphInterval.ValueChanged
         G_CFG_STEPWISE_DELAY = Convert.ToInt32(numGraphInterval.Value)
     End Sub
 #End Region
