@@ -38,9 +38,9 @@ Partial Class form_options
         Me.chkGraphEnabled = New System.Windows.Forms.CheckBox
         Me.grpSortAs = New System.Windows.Forms.GroupBox
         Me.txtSplitSep = New System.Windows.Forms.TextBox
-        Me.chkSplitSep = New System.Windows.Forms.RadioButton
-        Me.chkSplitWord = New System.Windows.Forms.RadioButton
-        Me.chkSplitChar = New System.Windows.Forms.RadioButton
+        Me.radSplitSep = New System.Windows.Forms.RadioButton
+        Me.radSplitWord = New System.Windows.Forms.RadioButton
+        Me.radSplitChar = New System.Windows.Forms.RadioButton
         Me.grpAuto.SuspendLayout()
         CType(Me.numAutoInterval, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpStepwise.SuspendLayout()
@@ -217,9 +217,9 @@ Partial Class form_options
         'grpSortAs
         '
         Me.grpSortAs.Controls.Add(Me.txtSplitSep)
-        Me.grpSortAs.Controls.Add(Me.chkSplitSep)
-        Me.grpSortAs.Controls.Add(Me.chkSplitWord)
-        Me.grpSortAs.Controls.Add(Me.chkSplitChar)
+        Me.grpSortAs.Controls.Add(Me.radSplitSep)
+        Me.grpSortAs.Controls.Add(Me.radSplitWord)
+        Me.grpSortAs.Controls.Add(Me.radSplitChar)
         Me.grpSortAs.Location = New System.Drawing.Point(12, 257)
         Me.grpSortAs.Name = "grpSortAs"
         Me.grpSortAs.Size = New System.Drawing.Size(217, 71)
@@ -234,37 +234,37 @@ Partial Class form_options
         Me.txtSplitSep.Size = New System.Drawing.Size(90, 20)
         Me.txtSplitSep.TabIndex = 4
         '
-        'chkSplitSep
+        'radSplitSep
         '
-        Me.chkSplitSep.AutoSize = True
-        Me.chkSplitSep.Location = New System.Drawing.Point(20, 42)
-        Me.chkSplitSep.Name = "chkSplitSep"
-        Me.chkSplitSep.Size = New System.Drawing.Size(93, 17)
-        Me.chkSplitSep.TabIndex = 3
-        Me.chkSplitSep.Text = "Trennzeichen:"
-        Me.chkSplitSep.UseVisualStyleBackColor = True
+        Me.radSplitSep.AutoSize = True
+        Me.radSplitSep.Location = New System.Drawing.Point(20, 42)
+        Me.radSplitSep.Name = "radSplitSep"
+        Me.radSplitSep.Size = New System.Drawing.Size(93, 17)
+        Me.radSplitSep.TabIndex = 3
+        Me.radSplitSep.Text = "Trennzeichen:"
+        Me.radSplitSep.UseVisualStyleBackColor = True
         '
-        'chkSplitWord
+        'radSplitWord
         '
-        Me.chkSplitWord.AutoSize = True
-        Me.chkSplitWord.Location = New System.Drawing.Point(116, 19)
-        Me.chkSplitWord.Name = "chkSplitWord"
-        Me.chkSplitWord.Size = New System.Drawing.Size(57, 17)
-        Me.chkSplitWord.TabIndex = 2
-        Me.chkSplitWord.Text = "Wörter"
-        Me.chkSplitWord.UseVisualStyleBackColor = True
+        Me.radSplitWord.AutoSize = True
+        Me.radSplitWord.Location = New System.Drawing.Point(116, 19)
+        Me.radSplitWord.Name = "radSplitWord"
+        Me.radSplitWord.Size = New System.Drawing.Size(57, 17)
+        Me.radSplitWord.TabIndex = 2
+        Me.radSplitWord.Text = "Wörter"
+        Me.radSplitWord.UseVisualStyleBackColor = True
         '
-        'chkSplitChar
+        'radSplitChar
         '
-        Me.chkSplitChar.AutoSize = True
-        Me.chkSplitChar.Checked = True
-        Me.chkSplitChar.Location = New System.Drawing.Point(20, 19)
-        Me.chkSplitChar.Name = "chkSplitChar"
-        Me.chkSplitChar.Size = New System.Drawing.Size(64, 17)
-        Me.chkSplitChar.TabIndex = 0
-        Me.chkSplitChar.TabStop = True
-        Me.chkSplitChar.Text = "Zeichen"
-        Me.chkSplitChar.UseVisualStyleBackColor = True
+        Me.radSplitChar.AutoSize = True
+        Me.radSplitChar.Checked = True
+        Me.radSplitChar.Location = New System.Drawing.Point(20, 19)
+        Me.radSplitChar.Name = "radSplitChar"
+        Me.radSplitChar.Size = New System.Drawing.Size(64, 17)
+        Me.radSplitChar.TabIndex = 0
+        Me.radSplitChar.TabStop = True
+        Me.radSplitChar.Text = "Zeichen"
+        Me.radSplitChar.UseVisualStyleBackColor = True
         '
         'form_options
         '
@@ -306,7 +306,7 @@ Partial Class form_options
     Friend WithEvents chkGraphColor As System.Windows.Forms.CheckBox
     Friend WithEvents grpSortAs As System.Windows.Forms.GroupBox
     Friend WithEvents txtSplitSep As System.Windows.Forms.TextBox
-    Friend WithEvents chkSplitSep As System.Windows.Forms.RadioButton
-    Friend WithEvents chkSplitWord As System.Windows.Forms.RadioButton
-    Friend WithEvents chkSplitChar As System.Windows.Forms.RadioButton
+    Friend WithEvents radSplitSep As System.Windows.Forms.RadioButton
+    Friend WithEvents radSplitWord As System.Windows.Forms.RadioButton
+    Friend WithEvents radSplitChar As System.Windows.Forms.RadioButton
 End Class

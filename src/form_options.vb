@@ -57,13 +57,13 @@ Public Class form_options
 #End Region
 
 #Region "Sortieren nach..."
-    Private Sub chkSplitChar_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSplitChar.CheckedChanged
+    Private Sub radSplitChar_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radSplitChar.CheckedChanged
         G_CFG_SPLIT = "Zeichen"
     End Sub
-    Private Sub chkSplitWord_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSplitWord.CheckedChanged
+    Private Sub radSplitWord_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radSplitWord.CheckedChanged
         G_CFG_SPLIT = "Wörter"
     End Sub
-    Private Sub chkSplitSep_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSplitSep.CheckedChanged
+    Private Sub radSplitSep_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radSplitSep.CheckedChanged
         G_CFG_SPLIT = "Trennzeichen"
     End Sub
     Private Sub txtSplitSep_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSplitSep.TextChanged

@@ -8,7 +8,7 @@ Public Class form_main_test
 
     Public Sub New()
         Main.Show()
-        Options.chkSplitChar.Checked = True
+        Options.radSplitChar.Checked = True
         Options.chkGraphEnabled.Checked = False
         Options.chkAutoEnabled.Checked = False
     End Sub
@@ -64,13 +64,13 @@ Public Class form_main_test
 
     <Fact>
     Sub SortByWords_DropsPunctuation_AndEndsEachWordWithSpace()
-        Options.chkSplitWord.Checked = True
+        Options.radSplitWord.Checked = True
         Assert.Equal("apfel Birne Kiwi ", Sort("Kiwi, apfel! Birne.", Main.xSortBubble))
     End Sub
 
     <Fact>
     Sub SortBySeparator_SortsParts_AndDoesNothingWithoutSeparator()
-        Options.chkSplitSep.Checked = True
+        Options.radSplitSep.Checked = True
         Options.txtSplitSep.Text = ";"
         Assert.Equal("Apfel birne kiwi ", Sort("kiwi;Apfel;birne", Main.xSortQuick))
         Options.txtSplitSep.Text = ", "
